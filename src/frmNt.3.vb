@@ -500,6 +500,10 @@ Partial Public Class frmNt
         End If
     End Sub
 
+    Private Sub CloseButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CloseButton.Click
+        Me.Close()
+    End Sub
+
     Private Sub SearchTextBox_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles SearchTextBox.TextChanged
         ' Search and Reset are only available while there is text to search for.
         Dim enabled As Boolean = SearchTextBox.Text <> ""
