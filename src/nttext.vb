@@ -78,7 +78,7 @@ Partial Public Class NtData
             .Add(New Object() {66, "V", "LK", 14, "1", "Ein Beispielvers für Lukas 14."})
             .Add(New Object() {67, "V", "LK", 15, "1", "Ein Beispielvers für Lukas 15."})
             .Add(New Object() {68, "V", "LK", 16, "1", "Ein Beispielvers für Lukas 16."})
-            .Add(New Object() {69, "V", "LK", 16, "2", "Sein Reichtum half ihm nicht."})
+            .Add(New Object() {69, "V", "LK", 16, "2", "Sein Reichtum machte ihn nicht reich."})
             .Add(New Object() {70, "V", "LK", 17, "1", "Ein Beispielvers für Lukas 17."})
             .Add(New Object() {71, "V", "LK", 17, "2", "Der Himmel ist hoch, und das Reich ist nah."})
             .Add(New Object() {72, "V", "LK", 18, "1", "Ein Beispielvers für Lukas 18."})

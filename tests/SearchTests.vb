@@ -50,24 +50,24 @@ Public Class SearchTests
         ' With both filters off any case and any word part is found.
         Dim page As String = Search("Reich")
         Assert.Contains("war " & Mark & "reich</span> an Korn", page)
-        Assert.Contains(Mark & "Reich</span>tum", page)
+        Assert.Contains(Mark & "Reich</span>tum machte ihn nicht " & Mark & "reich</span>.", page)
         Assert.Contains("Himmel" & Mark & "reich</span>", page)
-        Assert.Equal("7x", frm.SearchResultCountButton.Text)
+        Assert.Equal("8x", frm.SearchResultCountButton.Text)
 
         frm.CapCheckBox.Checked = True
         page = Field("SearchResult").ToString
         Assert.DoesNotContain("an Korn", page)
         Assert.DoesNotContain("Himmelreich", page)
-        Assert.Contains(Mark & "Reich</span>tum", page)
+        Assert.Contains(Mark & "Reich</span>tum machte ihn nicht reich.", page)
         Assert.Equal("5x", frm.SearchResultCountButton.Text)
 
         frm.CapCheckBox.Checked = False
         frm.WholeWordsCheckBox.Checked = True
         page = Field("SearchResult").ToString
         Assert.Contains("war " & Mark & "reich</span> an Korn", page)
-        Assert.DoesNotContain("Reichtum", page)
+        Assert.Contains("Reichtum machte ihn nicht " & Mark & "reich</span>.", page)
         Assert.DoesNotContain("Himmelreich", page)
-        Assert.Equal("5x", frm.SearchResultCountButton.Text)
+        Assert.Equal("6x", frm.SearchResultCountButton.Text)
 
         frm.CapCheckBox.Checked = True
         page = Field("SearchResult").ToString
