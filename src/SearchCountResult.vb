@@ -4,13 +4,11 @@
 Public Class SearchCountResult
 
     Private Counts As New Dictionary(Of String, Integer)
-    Private Total As Integer = 0
 
     Public Sub Add(ByVal Term As String, ByVal Count As Integer)
         Dim c As Integer = 0
         Counts.TryGetValue(Term, c)
         Counts(Term) = c + Count
-        Total += Count
     End Sub
 
     ''' <summary>
@@ -18,7 +16,7 @@ Public Class SearchCountResult
     ''' </summary>
     Public ReadOnly Property CountTotal() As String
         Get
-            Return Total.ToString & "x"
+            Return Counts.Values.Sum.ToString & "x"
         End Get
     End Property
 

@@ -371,6 +371,21 @@ Partial Public Class frmNt
     End Sub
 
     ''' <summary>
+    ''' Opens the style sheet with the book, chapter, subj and text styles that the text page and
+    ''' the search result page share.
+    ''' </summary>
+    Private Shared Sub AppendTextStyles(ByVal page As StringBuilder)
+        With page
+            .AppendLine("<style type=""text/css"">")
+            .AppendLine("body {font-family: Times New Roman; font-size: 11pt}")
+            .AppendLine(".book {font-size: 18pt; font-weight: bold; margin: 22px 0px 6px 0px}")
+            .AppendLine(".chapter {font-size: 12pt; font-weight: bold; margin: 10px 0px 6px 0px}")
+            .AppendLine(".subj {font-style: italic; margin: 6px 0px 5px 0px}")
+            .AppendLine(".text {font-size: 11pt; margin: 0px 0px 3px 0px}")
+        End With
+    End Sub
+
+    ''' <summary>
     ''' TextTable rows are read in stored order. A book or chapter heading is written whenever the
     ''' book or chapter id differs from the previous row.
     ''' </summary>
@@ -382,12 +397,7 @@ Partial Public Class frmNt
         TextCache = New StringBuilder
         With TextCache
             .AppendLine("<html><head><title>Das Neue Testament</title>")
-            .AppendLine("<style type=""text/css"">")
-            .AppendLine("body {font-family: Times New Roman; font-size: 11pt}")
-            .AppendLine(".book {font-size: 18pt; font-weight: bold; margin: 22px 0px 6px 0px}")
-            .AppendLine(".chapter {font-size: 12pt; font-weight: bold; margin: 10px 0px 6px 0px}")
-            .AppendLine(".subj {font-style: italic; margin: 6px 0px 5px 0px}")
-            .AppendLine(".text {font-size: 11pt; margin: 0px 0px 3px 0px}")
+            AppendTextStyles(TextCache)
             .AppendLine("</style>")
             .AppendLine("<script type=""text/javascript"">")
             .AppendLine("function gotoChapter(chp){")

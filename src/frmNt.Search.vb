@@ -16,12 +16,7 @@ Partial Public Class frmNt
     Private Sub AppendTextHeader()
         With SearchResult
             .AppendLine("<html><head><title>Suchergebnis</title>")
-            .AppendLine("<style type=""text/css"">")
-            .AppendLine("body {font-family: Times New Roman; font-size: 11pt}")
-            .AppendLine(".book {font-size: 18pt; font-weight: bold; margin: 22px 0px 6px 0px}")
-            .AppendLine(".chapter {font-size: 12pt; font-weight: bold; margin: 10px 0px 6px 0px}")
-            .AppendLine(".subj {font-style: italic; margin: 6px 0px 5px 0px}")
-            .AppendLine(".text {font-size: 11pt; margin: 0px 0px 3px 0px}")
+            AppendTextStyles(SearchResult)
             .AppendLine(".mark {background-color: " & If(MarkCheckBox.Checked, MarkColor, "transparent") & "}")
             .AppendLine("</style>")
             .AppendLine("<script type=""text/javascript"">")
@@ -86,10 +81,7 @@ Partial Public Class frmNt
     ''' phrase is marked whole rather than by a shorter term inside it.
     ''' </summary>
     Private Function MarkSearchResults(ByVal text As String) As String
-        Dim terms As New List(Of String)
-        For Each term As String In SearchStringList
-            terms.Add(term)
-        Next
+        Dim terms As Specialized.StringCollection = SearchStringList
         If terms.Count = 0 Then Return text
 
         Dim order() As Integer = Enumerable.Range(0, terms.Count).OrderByDescending(Function(i) terms(i).Length).ToArray
