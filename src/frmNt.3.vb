@@ -355,6 +355,10 @@ Partial Public Class frmNt
         ' Enter commits an entry that the typing rules leave waiting, such as "Luk. 1".
         If e.KeyCode = Keys.Enter Then
             GotoChapter2()
+        ElseIf e.KeyCode = Keys.Back AndAlso (ChapterSelectTextBox.Text = "1." OrElse ChapterSelectTextBox.Text = "2.") Then
+            ' TextChanged has already expanded the digit left by Backspace back to "1." or "2.",
+            ' so the prefix is cleared here, as an erased abbreviation is.
+            ResetChapterSelectTextBox()
         End If
     End Sub
 
@@ -551,9 +555,6 @@ Partial Public Class frmNt
         SearchResult = New StringBuilder
 
         AppendTextHeader()
-        ' A new SearchCountResult is created before the empty-text check, so the previous search's
-        ' counts are dropped on every call.
-        SearchCountRes = New SearchCountResult
 
         Try
             If SearchTextBox.Text = "" Then
@@ -564,6 +565,9 @@ Partial Public Class frmNt
             ' Sorting by ID keeps hits in text order. The book and chapter headings below rely on
             ' this because they are only written when the id changes.
             Dim SearchRows() As DataRow = NtData.TextTable.Select(ParseSearchTextBoxText(), "ID")
+            ' The counts are replaced only here, so an empty box or a filter the table rejects
+            ' leaves the page, the count button and its counts as they were.
+            SearchCountRes = New SearchCountResult
             Dim SearchRes As Boolean
             For i As Integer = 0 To SearchRows.Length - 1
                 SearchRes = True

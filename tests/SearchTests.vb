@@ -75,6 +75,12 @@ Public Class SearchTests
         Assert.DoesNotContain("Reichtum", page)
         Assert.Contains("das " & Mark & "Reich</span> ist nah", page)
         Assert.Equal("4x", frm.SearchResultCountButton.Text)
+
+        ' With the box cleared by hand a filter change keeps the last counts that the button shows.
+        frm.SearchTextBox.Text = ""
+        frm.CapCheckBox.Checked = False
+        Assert.Equal("4x", frm.SearchResultCountButton.Text)
+        Assert.Equal("4x", CType(Field("SearchCountRes"), SearchCountResult).CountTotal)
     End Sub
 
     <Fact>

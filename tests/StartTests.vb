@@ -53,6 +53,14 @@ Public Class StartTests
         box.Text &= "ja"
         box.Text &= "6"
         Assert.Equal("Jak. ", box.Text)
+
+        ' Backspace erases the "1." prefix instead of getting it back at once.
+        box.Text = ""
+        box.Text &= "1"
+        Assert.Equal("1.", box.Text)
+        box.Text = "1"
+        KeyUp(box, Keys.Back)
+        Assert.Equal("", box.Text)
     End Sub
 
     <Fact>
