@@ -169,28 +169,28 @@ Partial Public Class frmNt
                         Case "Apg. 2"
 
                         Case "Apg. 3" To "Apg. 9"
-                            GotoChapter2()
+                            GotoTypedChapter()
                         Case "Apg. 10" To "Apg. 28"
-                            GotoChapter2()
+                            GotoTypedChapter()
 
 
                         Case "Eph. 1" To "Eph. 6"
-                            GotoChapter2()
+                            GotoTypedChapter()
 
                         Case "Gal. 1" To "Gal. 6"
-                            GotoChapter2()
+                            GotoTypedChapter()
 
 
                         Case "Hebr. 1"
 
                         Case "Hebr. 2" To "Hebr. 9"
-                            GotoChapter2()
+                            GotoTypedChapter()
                         Case "Hebr. 10" To "Hebr. 13"
-                            GotoChapter2()
+                            GotoTypedChapter()
 
 
                         Case "Jak. 1" To "Jak. 5"
-                            GotoChapter2()
+                            GotoTypedChapter()
 
 
                         Case "Joh. 1"
@@ -198,13 +198,13 @@ Partial Public Class frmNt
                         Case "Joh. 2"
 
                         Case "Joh. 3" To "Joh. 9"
-                            GotoChapter2()
+                            GotoTypedChapter()
                         Case "Joh. 10" To "Joh. 21"
-                            GotoChapter2()
+                            GotoTypedChapter()
 
 
                         Case "Kol. 1" To "Kol. 4"
-                            GotoChapter2()
+                            GotoTypedChapter()
 
 
                         Case "Luk. 1"
@@ -212,17 +212,17 @@ Partial Public Class frmNt
                         Case "Luk. 2"
 
                         Case "Luk. 3" To "Luk. 9"
-                            GotoChapter2()
+                            GotoTypedChapter()
                         Case "Luk. 10" To "Luk. 24"
-                            GotoChapter2()
+                            GotoTypedChapter()
 
 
                         Case "Mk. 1"
 
                         Case "Mk. 2" To "Mk. 9"
-                            GotoChapter2()
+                            GotoTypedChapter()
                         Case "Mk. 10" To "Mk. 16"
-                            GotoChapter2()
+                            GotoTypedChapter()
 
 
                         Case "Mt. 1"
@@ -230,9 +230,9 @@ Partial Public Class frmNt
                         Case "Mt. 2"
 
                         Case "Mt. 3" To "Mt. 9"
-                            GotoChapter2()
+                            GotoTypedChapter()
                         Case "Mt. 10" To "Mt. 28"
-                            GotoChapter2()
+                            GotoTypedChapter()
 
 
                         Case "Offb. 1"
@@ -240,64 +240,64 @@ Partial Public Class frmNt
                         Case "Offb. 2"
 
                         Case "Offb. 3" To "Offb. 9"
-                            GotoChapter2()
+                            GotoTypedChapter()
                         Case "Offb. 10" To "Offb. 22"
-                            GotoChapter2()
+                            GotoTypedChapter()
 
                         Case "Phil. 1" To "Phil. 4"
-                            GotoChapter2()
+                            GotoTypedChapter()
 
 
                         Case "Röm. 1"
                         Case "Röm. 2" To "Röm. 9"
-                            GotoChapter2()
+                            GotoTypedChapter()
                         Case "Röm. 10" To "Röm. 16"
-                            GotoChapter2()
+                            GotoTypedChapter()
 
                         Case "Tit. 1" To "Tit. 3"
-                            GotoChapter2()
+                            GotoTypedChapter()
 
 
                         Case "1.Joh. 1" To "1.Joh. 5"
-                            GotoChapter2()
+                            GotoTypedChapter()
 
 
                         Case "1.Kor. 1"
                         Case "1.Kor. 2" To "1.Kor. 9"
-                            GotoChapter2()
+                            GotoTypedChapter()
                         Case "1.Kor. 10" To "1.Kor. 16"
-                            GotoChapter2()
+                            GotoTypedChapter()
 
 
                         Case "1.Petr. 1" To "1.Petr. 5"
-                            GotoChapter2()
+                            GotoTypedChapter()
 
 
                         Case "1.Thess. 1" To "1.Thess. 5"
-                            GotoChapter2()
+                            GotoTypedChapter()
 
 
                         Case "1.Tim. 1" To "1.Tim. 6"
-                            GotoChapter2()
+                            GotoTypedChapter()
 
 
                         Case "2.Kor. 1"
                         Case "2.Kor. 2" To "2.Kor. 9"
-                            GotoChapter2()
+                            GotoTypedChapter()
                         Case "2.Kor. 10" To "2.Kor. 13"
-                            GotoChapter2()
+                            GotoTypedChapter()
 
 
                         Case "2.Petr. 1" To "2.Petr. 3"
-                            GotoChapter2()
+                            GotoTypedChapter()
 
 
                         Case "2.Thess. 1" To "2.Thess. 3"
-                            GotoChapter2()
+                            GotoTypedChapter()
 
 
                         Case "2.Tim. 1" To "2.Tim. 4"
-                            GotoChapter2()
+                            GotoTypedChapter()
 
                         ' Any other text is rejected by dropping the character just typed. The
                         ' guard flag keeps this assignment from re-entering the handler.
@@ -321,7 +321,7 @@ Partial Public Class frmNt
     ''' match the last character is dropped, so Enter on an incomplete entry removes one character
     ''' instead of jumping.
     ''' </summary>
-    Private Sub GotoChapter2()
+    Private Sub GotoTypedChapter()
         With ChapterSelectTextBox
             Dim Rows() As DataRow
             ' Single quotes are doubled so the text can sit inside the quoted DataTable filter
@@ -354,7 +354,7 @@ Partial Public Class frmNt
     Private Sub ChapterSelectTextBox_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ChapterSelectTextBox.KeyUp
         ' Enter commits an entry that the typing rules leave waiting, such as "Luk. 1".
         If e.KeyCode = Keys.Enter Then
-            GotoChapter2()
+            GotoTypedChapter()
         ElseIf e.KeyCode = Keys.Back AndAlso (ChapterSelectTextBox.Text = "1." OrElse ChapterSelectTextBox.Text = "2.") Then
             ' TextChanged has already expanded the digit left by Backspace back to "1." or "2.",
             ' so the prefix is cleared here, as an erased abbreviation is.
@@ -427,7 +427,7 @@ Partial Public Class frmNt
                 cid = CInt(row(3))
                 Rows = NtData.ChaptersTable.Select("ChapterBookId='" + boo + "' and ChapterId=" + cid.ToString)
                 If Rows.Length > 0 Then
-                    ' The div id is book id plus chapter value, the target that GotoChapter2
+                    ' The div id is book id plus chapter value, the target that GotoTypedChapter
                     ' scrolls to.
                     TextCache.AppendLine("<div id=""" & boo & Rows(0)(1).ToString & """ class=""chapter"">" & Rows(0)(2).ToString & "</div>")
                 Else
@@ -455,7 +455,7 @@ Partial Public Class frmNt
     ''' Changing a filter reruns the search at once. With an empty search box, Search only refocuses
     ''' it.
     ''' </summary>
-    Private Sub WordCheckBox_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles WholeWordsCheckBox.CheckedChanged
+    Private Sub WholeWordsCheckBox_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles WholeWordsCheckBox.CheckedChanged
         WordFilterIsSet = WholeWordsCheckBox.Checked
         Search()
     End Sub

@@ -74,10 +74,10 @@ Partial Public Class frmNt
             crd.Panel.Height = BookPanelTitleHeight
 
             ctrl = crd.TitleLbl
-            AddHandler ctrl.Click, AddressOf Ctrl_Click
+            AddHandler ctrl.Click, AddressOf TitleLabel_Click
         Next
 
-        ' Set before any click, so Ctrl_Click always has a panel to collapse.
+        ' Set before any click, so TitleLabel_Click always has a panel to collapse.
         PrevBookPanel = Panel_Sel_MT
 
         NtData.Init()
@@ -124,25 +124,25 @@ Partial Public Class frmNt
     End Sub
 
     Private Sub CalculateChptPosButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CalculateChptPosButton.Click
-        ' The first tick increments n before use, so row 0 is never navigated. Instead, a value is
-        ' appended once the walk ends.
-        n = 0
+        ' The first tick increments ChptPosRow before use, so row 0 is never navigated. Instead, a
+        ' value is appended once the walk ends.
+        ChptPosRow = 0
         ' Each tick performs one navigation, so each scroll event can be appended before the next
         ' chapter is requested.
-        Tm.Interval = 100
-        Tm.Start()
+        ChptPosTimer.Interval = 100
+        ChptPosTimer.Start()
 
         Return
     End Sub
 
-    Private Sub CalculateChptPos(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tm.Tick
+    Private Sub CalculateChptPos(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChptPosTimer.Tick
         Dim bok As String
         Dim r As DataRow
         Dim res As Integer
 
-        n += 1
-        If n < NtData.ChaptersTable.Rows.Count Then
-            r = NtData.ChaptersTable.Rows(n)
+        ChptPosRow += 1
+        If ChptPosRow < NtData.ChaptersTable.Rows.Count Then
+            r = NtData.ChaptersTable.Rows(ChptPosRow)
             ' The key is the book code from column 0 joined to the chapter number from column 1,
             ' for example "HEB" + "1" = "HEB1". This is the same form as the chapter label names.
             bok = r(0).ToString + r(1).ToString
@@ -151,29 +151,29 @@ Partial Public Class frmNt
             Select Case bok
                 Case "HEB1"
                     ' PHL1 has no row of its own in ChaptersTable, so it is visited just before
-                    ' HEB1. Decrementing n makes the next tick read the HEB1 row again; PHL1 is
-                    ' then already listed, so HEB1 is navigated normally.
-                    If OneChapertBooksForChptPos.IndexOf("PHL1") < 0 Then
-                        OneChapertBooksForChptPos += "PHL1;"
-                        n -= 1
+                    ' HEB1. Decrementing ChptPosRow makes the next tick read the HEB1 row again;
+                    ' PHL1 is then already listed, so HEB1 is navigated normally.
+                    If OneChapterBooksForChptPos.IndexOf("PHL1") < 0 Then
+                        OneChapterBooksForChptPos += "PHL1;"
+                        ChptPosRow -= 1
                         bok = "PHL1"
                     End If
 
                 Case "OFF1"
                     ' The three single-chapter books before OFF1 are visited one per tick in this
-                    ' order, 2JH1, 3JH1, JUD1. Each one decrements n so the OFF1 row is revisited
-                    ' until all three are listed.
-                    If OneChapertBooksForChptPos.IndexOf("2JH1") < 0 Then
-                        OneChapertBooksForChptPos += "2JH1;"
-                        n -= 1
+                    ' order, 2JH1, 3JH1, JUD1. Each one decrements ChptPosRow so the OFF1 row is
+                    ' revisited until all three are listed.
+                    If OneChapterBooksForChptPos.IndexOf("2JH1") < 0 Then
+                        OneChapterBooksForChptPos += "2JH1;"
+                        ChptPosRow -= 1
                         bok = "2JH1"
-                    ElseIf OneChapertBooksForChptPos.IndexOf("3JH1") < 0 Then
-                        OneChapertBooksForChptPos += "3JH1;"
-                        n -= 1
+                    ElseIf OneChapterBooksForChptPos.IndexOf("3JH1") < 0 Then
+                        OneChapterBooksForChptPos += "3JH1;"
+                        ChptPosRow -= 1
                         bok = "3JH1"
-                    ElseIf OneChapertBooksForChptPos.IndexOf("JUD1") < 0 Then
-                        OneChapertBooksForChptPos += "JUD1;"
-                        n -= 1
+                    ElseIf OneChapterBooksForChptPos.IndexOf("JUD1") < 0 Then
+                        OneChapterBooksForChptPos += "JUD1;"
+                        ChptPosRow -= 1
                         bok = "JUD1"
                     End If
             End Select
@@ -182,7 +182,7 @@ Partial Public Class frmNt
             TextViewer.Url = New Uri("javascript:gotoChapter('" + bok + "');")
         Else
             ' Конец создания файла глав-позиций-на-странице
-            Tm.Stop()
+            ChptPosTimer.Stop()
             ' Clearing this stops HtmlWin_Scroll from appending further positions.
             GetChptPosData = False
             ' +Добавляем перед 1-й главой MT ее позицию в самом начале
@@ -212,7 +212,7 @@ Partial Public Class frmNt
         ' Добавление панели с цифрами глав
         Dim offsX As Integer = -18
         Dim offsY As Integer = 5
-        Dim startY As Integer
+        Dim startX As Integer
         Dim columnW As Integer = 32
         Dim rowH As Integer = 15
 
@@ -230,9 +230,8 @@ Partial Public Class frmNt
         Dim maxH As Integer = 0
         Dim curH As Integer
 
-        ' Despite its name, startY is the X coordinate. Column 1 starts at 1*32-18 = 14 and column
-        ' 2 at 46.
-        startY = col * columnW + offsX
+        ' Column 1 starts at x = 1*32-18 = 14 and column 2 at 46.
+        startX = col * columnW + offsX
         ' В панель не б помещаться столюко, что колонку надо усекать 10-ю ячейками
         If ChaptersCount > 1 Then
             Dim lblCount As Integer = ChaptersCount
@@ -244,7 +243,7 @@ Partial Public Class frmNt
                     row = 1
                     col += 1
 
-                    startY = col * columnW + offsX
+                    startX = col * columnW + offsX
                 End If
 
                 ' Row 1 sits at 1*15+5 = 20 and row 10 at 155.
@@ -260,7 +259,7 @@ Partial Public Class frmNt
                 chpLbl.Name = TitleLbl.Name.Substring(10) + l.ToString()
                 chpLbl.Text = l.ToString()
                 chpLbl.Font = New Font(New FontFamily("Microsoft Sans Serif"), 8.25F, FontStyle.Bold, GraphicsUnit.Point)
-                chpLbl.Location = New Point(startY, curH)
+                chpLbl.Location = New Point(startX, curH)
                 chpLbl.Size = New Size(21, 13)
                 chpLbl.TextAlign = ContentAlignment.TopRight
                 chpLbl.Parent = CrdPanel
@@ -299,7 +298,7 @@ Partial Public Class frmNt
         TextViewer.Url = New Uri("javascript:gotoChapter('" + lbl.Name + "');")
     End Sub
 
-    Private Sub Ctrl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TitleLabel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim ctrl As Control
         Dim pnl As Panel
         Dim crd As PanelCard
@@ -348,22 +347,22 @@ Partial Public Class frmNt
     End Sub
 
     Private Sub HtmlWin_Scroll(ByVal sender As System.Object, ByVal e As System.Windows.Forms.HtmlElementEventArgs)
-        Dim ScrollTopCurent As Integer
+        Dim ScrollTopCurrent As Integer
         Dim i As Integer
 
-        ScrollTopCurent = TextViewer.Document.Body.ScrollTop
+        ScrollTopCurrent = TextViewer.Document.Body.ScrollTop
 
         ' While recording, every scroll event appends its scroll top, followed by a comma, to
         ' ChptPosData.
         If GetChptPosData Then
-            TextBox1.Text = ScrollTopCurent.ToString + ","
+            TextBox1.Text = ScrollTopCurrent.ToString + ","
             ChptPosData.Append(TextBox1.Text)
         Else
             ' This picks the first chapter whose boundary is still below the scroll position, so
             ' it relies on ChptPos being ascending and at least as long as ChptText. A scroll top
             ' beyond the last entry leaves the label unchanged.
             For i = 0 To ChptText.Length - 1
-                If ScrollTopCurent < ChptPos(i) Then
+                If ScrollTopCurrent < ChptPos(i) Then
                     ChapterLabel.Text = ChptText(i)
                     Exit For
                 End If

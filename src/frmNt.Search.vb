@@ -47,7 +47,7 @@ Partial Public Class frmNt
             If term <> "" Then
                 SearchStringList.Add(term)
                 If filter.Length > 0 Then filter.Append(" AND ")
-                ' Single quotes are doubled as in GotoChapter2.
+                ' Single quotes are doubled as in GotoTypedChapter.
                 filter.Append("Text LIKE '%" & term.Replace("'", "''") & "%'")
             End If
         Next

@@ -57,20 +57,20 @@ Partial Public Class frmNt
     Dim SearchCountRes As SearchCountResult
 
     Dim GetChptPosData As Boolean = False
-    Dim OneChapertBooksForChptPos As String = ""
+    Dim OneChapterBooksForChptPos As String = ""
     ''' <summary>
     ''' Unlike TextCache and SearchResult, this builder exists from construction, so it can be
     ''' appended to without a check.
     ''' </summary>
     Dim ChptPosData As New StringBuilder
 
-    Dim n As Integer
+    Dim ChptPosRow As Integer
     ''' <summary>
     ''' This timer is created by its field initializer, which runs before InitializeComponent, so it
     ''' exists before any control does. A Windows Forms timer raises Tick on the UI thread, so its
     ''' handler may touch controls directly.
     ''' </summary>
-    Dim WithEvents Tm As New System.Windows.Forms.Timer
+    Dim WithEvents ChptPosTimer As New System.Windows.Forms.Timer
 #End Region
 
     ''' <summary>
