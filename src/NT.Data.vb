@@ -48,7 +48,6 @@ Partial Public Class NtData
     Public Shared Function GetChapterText() As String()
 
         Dim items As New List(Of String)
-        Dim t As String
 
         For i As Integer = 0 To ChaptersTable.Rows.Count - 1
 
@@ -68,8 +67,7 @@ Partial Public Class NtData
             End If
 
             ' Column 3 is ChapterText2, the title used for display.
-            t = ChaptersTable.Rows(i)(3).ToString
-            items.Add(t)
+            items.Add(ChaptersTable.Rows(i)(3).ToString)
 
         Next
 

@@ -73,8 +73,7 @@ Partial Public Class frmNt
             ' Every book starts collapsed to its title height.
             crd.Panel.Height = BookPanelTitleHeight
 
-            ctrl = crd.TitleLbl
-            AddHandler ctrl.Click, AddressOf TitleLabel_Click
+            AddHandler crd.TitleLbl.Click, AddressOf TitleLabel_Click
         Next
 
         ' Set before any click, so TitleLabel_Click always has a panel to collapse.
@@ -234,8 +233,7 @@ Partial Public Class frmNt
         startX = col * columnW + offsX
         ' В панель не б помещаться столюко, что колонку надо усекать 10-ю ячейками
         If ChaptersCount > 1 Then
-            Dim lblCount As Integer = ChaptersCount
-            For l As Integer = 1 To lblCount
+            For l As Integer = 1 To ChaptersCount
                 row += 1
                 ' Each column holds at most 10 chapters, so a book with 28 chapters uses 3
                 ' columns.
