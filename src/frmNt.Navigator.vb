@@ -1,19 +1,6 @@
 Partial Public Class frmNt
     Inherits System.Windows.Forms.Form
 
-    ' Книги с их размерами и расположением в панели
-
-    ' Панель предыдущей выбранной книги в навигации
-
-    ' Высота панели книги с названием без учета смещения
-
-    ' Расположение глав и номера глав
-    ' Массивы, используемые при вычислении положения глав
-
-    ' Признак создания текстового файла с глововыми позициями
-    ' Список книг, имеющих только одну главу. Используется в GetChptPosData
-    ' Полученное расположение глав
-
     Private Sub Me_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' назначенные WebBrowser "горячие клавиши" не работают. Включаем их
         TextViewer.WebBrowserShortcutsEnabled = True

@@ -19,9 +19,12 @@ Partial Public Class frmNt
     Dim TextCache As StringBuilder
     Dim SearchResult As StringBuilder
 
+    ' Книги с их размерами и расположением в панели
     Dim PanelCardList As List(Of PanelCard)
+    ' Панель предыдущей выбранной книги в навигации
     Dim PrevBookPanel As Panel
 
+    ' Высота панели книги с названием без учета смещения
     Dim BookPanelTitleHeight As Integer = 18
 
     ''' <summary>
@@ -45,6 +48,8 @@ Partial Public Class frmNt
     Dim TextColor As Color = Color.Black
     Dim TextColorMouseover As Color = Color.FromArgb(40, 130, 150)
 
+    ' Расположение глав и номера глав
+    ' Массивы, используемые при вычислении положения глав
     ''' <summary>
     ''' Both arrays are Nothing until sized, so reading Length before then throws.
     ''' </summary>
@@ -56,8 +61,11 @@ Partial Public Class frmNt
 
     Dim SearchCountRes As SearchCountResult
 
+    ' Признак создания текстового файла с глововыми позициями
     Dim GetChptPosData As Boolean = False
+    ' Список книг, имеющих только одну главу. Используется в GetChptPosData
     Dim OneChapterBooksForChptPos As String = ""
+    ' Полученное расположение глав
     ''' <summary>
     ''' Unlike TextCache and SearchResult, this builder exists from construction, so it can be
     ''' appended to without a check.
