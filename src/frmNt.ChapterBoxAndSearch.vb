@@ -394,7 +394,7 @@ Partial Public Class frmNt
     ''' book or chapter id differs from the previous row.
     ''' </summary>
     Private Sub PrepareTextForViewer()
-        Dim boo As String = ""
+        Dim bookId As String = ""
         Dim cid As Integer = -1
         Dim Rows() As DataRow
 
@@ -413,11 +413,11 @@ Partial Public Class frmNt
         End With
 
         For Each row As DataRow In NtData.TextTable.Rows
-            If boo <> row(2).ToString Then
-                boo = row(2).ToString
+            If bookId <> row(2).ToString Then
+                bookId = row(2).ToString
                 ' Assumes every book id has a row in BooksTable; indexing an empty Select result
                 ' throws.
-                TextCache.AppendLine("<div class=""book"">" & NtData.BooksTable.Select("BookId='" & boo & "'")(0)(1).ToString & "</div>")
+                TextCache.AppendLine("<div class=""book"">" & NtData.BooksTable.Select("BookId='" & bookId & "'")(0)(1).ToString & "</div>")
                 ' Resetting the chapter to -1 forces a heading for the new book's first chapter,
                 ' even if its number equals the last chapter of the previous book.
                 cid = -1
@@ -425,15 +425,15 @@ Partial Public Class frmNt
 
             If cid <> CInt(row(3)) Then
                 cid = CInt(row(3))
-                Rows = NtData.ChaptersTable.Select("ChapterBookId='" + boo + "' and ChapterId=" + cid.ToString)
+                Rows = NtData.ChaptersTable.Select("ChapterBookId='" + bookId + "' and ChapterId=" + cid.ToString)
                 If Rows.Length > 0 Then
                     ' The div id is book id plus chapter value, the target that GotoTypedChapter
                     ' scrolls to.
-                    TextCache.AppendLine("<div id=""" & boo & Rows(0)(1).ToString & """ class=""chapter"">" & Rows(0)(2).ToString & "</div>")
+                    TextCache.AppendLine("<div id=""" & bookId & Rows(0)(1).ToString & """ class=""chapter"">" & Rows(0)(2).ToString & "</div>")
                 Else
                     ' Without a chapter row, an empty span still provides an anchor named book id
                     ' plus "1".
-                    TextCache.AppendLine("<span id=""" & boo & "1"" class=""chapter""></span>")
+                    TextCache.AppendLine("<span id=""" & bookId & "1"" class=""chapter""></span>")
                 End If
             End If
 
@@ -548,7 +548,7 @@ Partial Public Class frmNt
 
     Private Sub Search()
         Dim SuccessCount As Integer = 0
-        Dim boo As String = ""
+        Dim bookId As String = ""
         Dim cid As Integer = -1
         Dim Rows() As DataRow
 
@@ -584,15 +584,15 @@ Partial Public Class frmNt
 
                     If SearchRes Then
                         SuccessCount += 1
-                        If boo <> .Item(2).ToString Then
-                            boo = .Item(2).ToString
-                            SearchResult.AppendLine("<div class=""book"">" & NtData.BooksTable.Select("BookId='" & boo & "'")(0)(1).ToString & "</div>")
+                        If bookId <> .Item(2).ToString Then
+                            bookId = .Item(2).ToString
+                            SearchResult.AppendLine("<div class=""book"">" & NtData.BooksTable.Select("BookId='" & bookId & "'")(0)(1).ToString & "</div>")
                             cid = -1
                         End If
 
                         If cid <> CInt(.Item(3)) Then
                             cid = CInt(.Item(3))
-                            Rows = NtData.ChaptersTable.Select("ChapterBookId='" + boo + "' and ChapterId=" + cid.ToString)
+                            Rows = NtData.ChaptersTable.Select("ChapterBookId='" + bookId + "' and ChapterId=" + cid.ToString)
                             If Rows.Length > 0 Then
                                 SearchResult.AppendLine("<div class=""chapter"">" & Rows(0)(2).ToString & "</div>")
                             End If

@@ -122,7 +122,7 @@ Partial Public Class frmNt
     End Sub
 
     Private Sub CalculateChptPos(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChptPosTimer.Tick
-        Dim bok As String
+        Dim anchorId As String
         Dim r As DataRow
         Dim res As Integer
 
@@ -131,10 +131,10 @@ Partial Public Class frmNt
             r = NtData.ChaptersTable.Rows(ChptPosRow)
             ' The key is the book code from column 0 joined to the chapter number from column 1,
             ' for example "HEB" + "1" = "HEB1". This is the same form as the chapter label names.
-            bok = r(0).ToString + r(1).ToString
+            anchorId = r(0).ToString + r(1).ToString
             r = Nothing
 
-            Select Case bok
+            Select Case anchorId
                 Case "HEB1"
                     ' PHL1 has no row of its own in ChaptersTable, so it is visited just before
                     ' HEB1. Decrementing ChptPosRow makes the next tick read the HEB1 row again;
@@ -142,7 +142,7 @@ Partial Public Class frmNt
                     If OneChapterBooksForChptPos.IndexOf("PHL1") < 0 Then
                         OneChapterBooksForChptPos += "PHL1;"
                         ChptPosRow -= 1
-                        bok = "PHL1"
+                        anchorId = "PHL1"
                     End If
 
                 Case "OFF1"
@@ -152,20 +152,20 @@ Partial Public Class frmNt
                     If OneChapterBooksForChptPos.IndexOf("2JH1") < 0 Then
                         OneChapterBooksForChptPos += "2JH1;"
                         ChptPosRow -= 1
-                        bok = "2JH1"
+                        anchorId = "2JH1"
                     ElseIf OneChapterBooksForChptPos.IndexOf("3JH1") < 0 Then
                         OneChapterBooksForChptPos += "3JH1;"
                         ChptPosRow -= 1
-                        bok = "3JH1"
+                        anchorId = "3JH1"
                     ElseIf OneChapterBooksForChptPos.IndexOf("JUD1") < 0 Then
                         OneChapterBooksForChptPos += "JUD1;"
                         ChptPosRow -= 1
-                        bok = "JUD1"
+                        anchorId = "JUD1"
                     End If
             End Select
 
             ' Тут скобка должна уже быть
-            TextViewer.Url = New Uri("javascript:gotoChapter('" + bok + "');")
+            TextViewer.Url = New Uri("javascript:gotoChapter('" + anchorId + "');")
         Else
             ' Конец создания файла глав-позиций-на-странице
             ChptPosTimer.Stop()
